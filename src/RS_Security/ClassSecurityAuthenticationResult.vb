@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 
-Namespace RS_Setting
+Namespace RS_Security
     '''<summary>
     '''List all messages will be return at authentication
     '''</summary>
