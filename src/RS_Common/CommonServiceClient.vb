@@ -262,7 +262,7 @@ Namespace RS_Common
             Return MyBase.Channel.GetFoIntBloombergAIMTrnByDate(request)
         End Function
         
-        Public Function GetFoIntBloombergAIMTrnByDate(ByVal v_dtBizDate As Date) As DsProGenFo.FoIntBloombergAIMTrnDataTable
+        Public Function GetFoIntBloombergAIMTrnByDate(ByVal v_dtBizDate As Date) As SylaNia.RS_Utility.DsProGenFo.FoIntBloombergAIMTrnDataTable
             Dim inValue As SylaNia.RS_Common.GetFoIntBloombergAIMTrnByDateRequest = New SylaNia.RS_Common.GetFoIntBloombergAIMTrnByDateRequest()
             inValue.v_dtBizDate = v_dtBizDate
             Dim retVal As SylaNia.RS_Common.GetFoIntBloombergAIMTrnByDateResponse = CType(Me,SylaNia.RS_Common.ICommonService).GetFoIntBloombergAIMTrnByDate(inValue)
