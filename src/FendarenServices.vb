@@ -92,7 +92,7 @@ Public Class FendarenServices
             Dim baseHttpBinding_2 As BasicHttpBinding
             baseHttpBinding_2 = New BasicHttpBinding
             baseHttpBinding_2.MaxReceivedMessageSize = Int32.MaxValue
-            CTM_WCFService = New CTM_WCFService.EmailServiceClient(baseHttpBinding_2, New EndpointAddress("http://203.0.113.10/CTM_WCF/EmailService.svc"))
+            CTM_WCFService = New CTM_WCFService.EmailServiceClient(baseHttpBinding_2, New EndpointAddress(If(System.Configuration.ConfigurationManager.AppSettings("CTM_WCFServiceAddress"), "http://203.0.113.10/CTM_WCF/EmailService.svc")))
 
         Catch ex As Exception
             Throw
