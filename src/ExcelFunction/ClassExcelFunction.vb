@@ -510,7 +510,7 @@ Public Class ClassExcelFunction
 
     Public Shared Function PortfolioTranDetailsImport(ByVal v_dtValDate As Date, ByVal v_sFundGrp As String, ByVal v_sProductType As String, ByVal v_sSheet As String, ByVal v_iRow As Integer,
                                      ByVal v_iCol As Integer, ByVal v_bHeader As Boolean) As Integer
-        Dim dsResults As New RS_RadarReport.DsProBndBo.sp_RPTMSTTRNDetailsDataTable
+        Dim dsResults As New DsProBndBo.sp_RPTMSTTRNDetailsDataTable
         Try
             objApp = ExcelDnaUtil.Application
             objApp.Calculation = XlCalculation.xlCalculationManual
@@ -688,7 +688,9 @@ Public Class ClassExcelFunction
     Public Shared Sub RunQueryStringArray(ByVal v_sSQL As String())
 
         Dim dsResults As New DataSet
-
+        For Each strSQL As String In v_sSQL
+            RunQuery(strSQL)
+        Next
     End Sub
 
     Public Shared Function GetSingleValuefromDB(ByVal v_sSQL As String) As String
@@ -868,6 +870,7 @@ Public Class ClassExcelFunction
                     If response.StatusCode = System.Net.HttpStatusCode.OK Then
                         If Newtonsoft.Json.JsonConvert.DeserializeObject(Of Boolean)(response.Content.ReadAsStringAsync().Result) Then
                             MsgBox("Password successfully changed.", vbInformation, "Information")
+                            Return True
                         Else
                             MsgBox("Password changed failed. Please verify your password and try again", vbInformation, "Information")
                         End If
@@ -961,6 +964,7 @@ Public Class ClassExcelFunction
                     If response.StatusCode = System.Net.HttpStatusCode.OK Then
                         Dim v_tempPassword As String = Newtonsoft.Json.JsonConvert.DeserializeObject(Of String)(response.Content.ReadAsStringAsync().Result)
                         MsgBox("Password reset : " & v_tempPassword, vbInformation, "Information")
+                        Return True
                     ElseIf response.StatusCode = System.Net.HttpStatusCode.Unauthorized Then
                         MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ",  Unauthorized. Session Expired. Please connect/login again")
                         Return False
