@@ -800,14 +800,6 @@ Public Class ClassExcelFunction
             Dim dsResults As New DataSet
             dsResults = FendarenServices.CommonService.RunQuery("SELECT qFundCode, FundName  FROM aaAAAFundSdf")
 
-            If dsResults.Tables(0).Rows.Count > 1 Then
-                Throw New Exception("Function cannot return more than one row data")
-            End If
-
-            If dsResults.Tables(0).Columns.Count > 1 Then
-                Throw New Exception("Function cannot return more than one column data")
-            End If
-
 
             For iRow = 1 To dsResults.Tables(0).Rows.Count
                 For iCol = 1 To dsResults.Tables(0).Columns.Count
