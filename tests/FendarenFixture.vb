@@ -20,7 +20,7 @@ Public Class FendarenFixture
     Private ReadOnly _server As Process
 
     Public Sub New()
-        Dialogs.Start(AddressOf Shown.Enqueue)
+        SylaNia.Start.Dialogs.Start(AddressOf Shown.Enqueue)
         If Listening(5081) Then Return
         _server = Process.Start(New ProcessStartInfo("mono", Path.Combine(Root, "stubs/FendarenServer/bin/Debug/net48/FendarenServer.exe")) With {
                                 .UseShellExecute = False, .RedirectStandardOutput = True})
