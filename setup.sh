@@ -7,7 +7,7 @@ SUDO=""
 [ "$(id -u)" -eq 0 ] || SUDO="sudo"
 export DEBIAN_FRONTEND=noninteractive
 $SUDO apt-get update
-$SUDO apt-get install -y --no-install-recommends mono-complete xvfb xauth postgresql ca-certificates
+$SUDO apt-get install -y mono-complete xvfb xauth postgresql ca-certificates
 if [ -x stubs/db/start-db.sh ]; then
   $SUDO bash stubs/db/start-db.sh
 fi
