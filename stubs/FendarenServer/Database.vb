@@ -17,11 +17,16 @@ Public Class Database
     End Function
 
     Public Shared Function Query(sql As String, ParamArray values() As Object) As DataTable
-        Dim dt As New DataTable("Table")
+        Return Fill(New DataTable("Table"), sql, values)
+    End Function
+
+    ' Fills a typed table: its columns take the result's columns of the same name in any case
+    ' (PostgreSQL answers unquoted names in lower case); the result's other columns are added
+    Public Shared Function Fill(Of T As DataTable)(table As T, sql As String, ParamArray values() As Object) As T
         Using conn As New NpgsqlConnection(ConnectionString), adapter As New NpgsqlDataAdapter(NewCommand(sql, conn, values))
-            adapter.Fill(dt)
+            adapter.Fill(table)
         End Using
-        Return dt
+        Return table
     End Function
 
     ' Answers the number of rows changed

@@ -1,6 +1,9 @@
 ' Stand-in for the Fendaren server (the real one can't be had): reads its settings from App.config,
 ' starts its services on loopback, prints their addresses and runs until killed.
 Imports System.Configuration
+Imports System.ServiceModel
+Imports System.ServiceModel.Channels
+Imports Microsoft.ServiceModel.Samples
 
 Module Program
 
@@ -13,7 +16,27 @@ Module Program
         api.Start()
         Console.WriteLine("REST API: " & api.BaseAddress)
 
+        ' The WCF services at the addresses FendarenServices builds from its BaseWebServiceAddress
+        Dim wcfBase As String = ConfigurationManager.AppSettings("WcfBaseAddress")
+        Dim basic As New BasicHttpBinding With {.MaxReceivedMessageSize = Int32.MaxValue}
+        ' FendarenServices' binding for these four, less the transaction flow and security elements that Mono can't open
+        Dim gzip As New CustomBinding(New GZipMessageEncodingBindingElement(New BinaryMessageEncodingBindingElement()),
+                                      New HttpTransportBindingElement With {.MaxReceivedMessageSize = Int32.MaxValue})
+        StartService(GetType(SecurityService), GetType(ISecurityService), basic, wcfBase & "/SecurityService.svc")
+        StartService(GetType(CommonService), GetType(ICommonService), gzip, wcfBase & "/CommonService.svc")
+        StartService(GetType(SettingService), GetType(ISettingService), gzip, wcfBase & "/SettingService.svc")
+        StartService(GetType(UtilityService), GetType(IUtilityService), gzip, wcfBase & "/UtilityService.svc")
+        StartService(GetType(RadarReportService), GetType(IRadarReportService), gzip, wcfBase & "/RadarReportService.svc")
+        StartService(GetType(EmailService), GetType(IEmailService), basic, wcfBase & "/CTM_WCF/EmailService.svc")
+
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
+    End Sub
+
+    Private Sub StartService(service As Type, contract As Type, binding As Binding, address As String)
+        Dim host As New ServiceHost(service)
+        host.AddServiceEndpoint(contract, binding, address)
+        host.Open()
+        Console.WriteLine("WCF: " & address)
     End Sub
 
 End Module
