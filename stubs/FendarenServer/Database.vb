@@ -1,18 +1,24 @@
 ' Stand-in for the Fendaren server (the real one can't be had): its access to the PostgreSQL database
 ' that stubs/db/start-db.sh loads. SQL that a client sends runs as sent (RunQuery); the server's own
 ' SQL takes its values as parameters @p0, @p1, ... (Query, Execute).
+Imports System.Text.RegularExpressions
 Imports Npgsql
 
 Public Class Database
     Public Shared ConnectionString As String
 
-    ' Each result set becomes a table; SQL that returns none answers one empty table
+    ' Each result set becomes a table; SQL that returns none answers one empty table. PostgreSQL
+    ' answers an unquoted column name in lower case: it gets back the case the SQL writes it in.
     Public Shared Function RunQuery(sql As String) As DataSet
         Dim ds As New DataSet
         Using conn As New NpgsqlConnection(ConnectionString), adapter As New NpgsqlDataAdapter(sql, conn)
             adapter.Fill(ds)
         End Using
         If ds.Tables.Count = 0 Then ds.Tables.Add("Table")
+        For Each column As DataColumn In ds.Tables.Cast(Of DataTable).SelectMany(Function(t) t.Columns.Cast(Of DataColumn))
+            Dim written As Match = Regex.Match(sql, "\b" & Regex.Escape(column.ColumnName) & "\b", RegexOptions.IgnoreCase)
+            If column.ColumnName = column.ColumnName.ToLowerInvariant() AndAlso written.Success Then column.ColumnName = written.Value
+        Next
         Return ds
     End Function
 
