@@ -3,8 +3,6 @@
 Imports System.Configuration
 Imports System.ServiceModel
 Imports System.ServiceModel.Channels
-Imports System.ServiceModel.Description
-Imports System.ServiceModel.Dispatcher
 Imports Microsoft.ServiceModel.Samples
 
 Module Program
@@ -36,39 +34,9 @@ Module Program
 
     Private Sub StartService(service As Type, contract As Type, binding As Binding, address As String)
         Dim host As New ServiceHost(service)
-        host.AddServiceEndpoint(contract, binding, address).Behaviors.Add(New ConnectionClose())
+        host.AddServiceEndpoint(contract, binding, address)
         host.Open()
         Console.WriteLine("WCF: " & address)
     End Sub
 
 End Module
-
-' Each reply asks the client to close its connection. Mono's HttpWebRequest, reusing a kept-alive
-' connection, now and then never sends the next request (the call times out): a new connection each time avoids it.
-Public Class ConnectionClose
-    Implements IEndpointBehavior, IDispatchMessageInspector
-
-    Public Sub ApplyDispatchBehavior(endpoint As ServiceEndpoint, endpointDispatcher As EndpointDispatcher) Implements IEndpointBehavior.ApplyDispatchBehavior
-        endpointDispatcher.DispatchRuntime.MessageInspectors.Add(Me)
-    End Sub
-
-    Public Sub BeforeSendReply(ByRef reply As Message, correlationState As Object) Implements IDispatchMessageInspector.BeforeSendReply
-        Dim http As New HttpResponseMessageProperty()
-        http.Headers(Net.HttpResponseHeader.Connection) = "close"
-        reply.Properties(HttpResponseMessageProperty.Name) = http
-    End Sub
-
-    Public Function AfterReceiveRequest(ByRef request As Message, channel As IClientChannel, instanceContext As InstanceContext) As Object Implements IDispatchMessageInspector.AfterReceiveRequest
-        Return Nothing
-    End Function
-
-    Public Sub AddBindingParameters(endpoint As ServiceEndpoint, bindingParameters As BindingParameterCollection) Implements IEndpointBehavior.AddBindingParameters
-    End Sub
-
-    Public Sub ApplyClientBehavior(endpoint As ServiceEndpoint, clientRuntime As ClientRuntime) Implements IEndpointBehavior.ApplyClientBehavior
-    End Sub
-
-    Public Sub Validate(endpoint As ServiceEndpoint) Implements IEndpointBehavior.Validate
-    End Sub
-
-End Class
