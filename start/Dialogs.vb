@@ -13,6 +13,9 @@ Public Module Dialogs
     Public Sub Start(read As Action(Of String))
         If _started Then Return
         _started = True
+        ' Mono's WCF client now and then deadlocks a synchronous call on a thread that holds the
+        ' Windows Forms synchronization context, which the first dialog would install.
+        WindowsFormsSynchronizationContext.AutoInstall = False
         Dim answerer As New Threading.Thread(
             Sub()
                 Do
