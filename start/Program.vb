@@ -63,10 +63,11 @@ Public Module Program
         If name.StartsWith("SecurityManager.", StringComparison.OrdinalIgnoreCase) Then owner = GetType(SecurityManager)
         name = name.Substring(name.LastIndexOf("."c) + 1)
 
-        Dim method As MethodInfo = owner.GetMethods(BindingFlags.Public Or BindingFlags.Static).First(
+        Dim method As MethodInfo = owner.GetMethods(BindingFlags.Public Or BindingFlags.Static).FirstOrDefault(
             Function(m) String.Equals(m.Name, name, StringComparison.OrdinalIgnoreCase) AndAlso
                         args.Count <= m.GetParameters().Length AndAlso
                         args.Count >= m.GetParameters().Count(Function(p) Not p.IsOptional))
+        If method Is Nothing Then Throw New MissingMethodException(owner.Name & " has no function " & name & " that takes " & args.Count & " argument(s)")
         Dim parameters As ParameterInfo() = method.GetParameters()
         Dim values(parameters.Length - 1) As Object
         For i As Integer = 0 To parameters.Length - 1

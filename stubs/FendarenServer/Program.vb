@@ -18,10 +18,10 @@ Module Program
 
         ' The WCF services at the addresses FendarenServices builds from its BaseWebServiceAddress
         Dim wcfBase As String = ConfigurationManager.AppSettings("WcfBaseAddress")
-        Dim basic As New BasicHttpBinding With {.MaxReceivedMessageSize = Int32.MaxValue}
+        Dim basic As New BasicHttpBinding With {.MaxReceivedMessageSize = Int32.MaxValue, .HostNameComparisonMode = HostNameComparisonMode.Exact}
         ' FendarenServices' binding for these four, less the transaction flow and security elements that Mono can't open
         Dim gzip As New CustomBinding(New GZipMessageEncodingBindingElement(New BinaryMessageEncodingBindingElement()),
-                                      New HttpTransportBindingElement With {.MaxReceivedMessageSize = Int32.MaxValue})
+                                      New HttpTransportBindingElement With {.MaxReceivedMessageSize = Int32.MaxValue, .HostNameComparisonMode = HostNameComparisonMode.Exact})
         StartService(GetType(SecurityService), GetType(ISecurityService), basic, wcfBase & "/SecurityService.svc")
         StartService(GetType(CommonService), GetType(ICommonService), gzip, wcfBase & "/CommonService.svc")
         StartService(GetType(SettingService), GetType(ISettingService), gzip, wcfBase & "/SettingService.svc")
