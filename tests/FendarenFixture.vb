@@ -22,8 +22,7 @@ Public Class FendarenFixture
     Public Sub New()
         SylaNia.Start.Dialogs.Start(AddressOf Shown.Enqueue)
         If Listening(5081) Then Return
-        _server = Process.Start(New ProcessStartInfo("mono", Path.Combine(Root, "stubs/FendarenServer/bin/Debug/net48/FendarenServer.exe")) With {
-                                .UseShellExecute = False, .RedirectStandardOutput = True})
+        _server = Process.Start(New ProcessStartInfo("mono", Path.Combine(Root, "stubs/FendarenServer/bin/Debug/net48/FendarenServer.exe")) With {.UseShellExecute = False})
         For i As Integer = 1 To 100
             If Listening(5080) AndAlso Listening(5081) Then Return
             Threading.Thread.Sleep(200)
