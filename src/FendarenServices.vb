@@ -113,7 +113,7 @@ Public Class FendarenServices
                 End Try
             End Try
         End Try
-        EP.Behaviors.Add(C)
+        EP.Behaviors.Add(C.Clone())
         EP.Behaviors.Add(New HeaderBehaviorExtension())
     End Sub
 
