@@ -80,6 +80,7 @@ Public Class MyX509Validator
         If certificate Is Nothing Then
             Throw New ArgumentNullException("certificate")
         End If
+        System.IdentityModel.Selectors.X509CertificateValidator.ChainTrust.Validate(certificate)
         If certificate.SubjectName.Name.Contains("CN=FendarenCA") = False Then
             Throw New System.IdentityModel.Tokens.SecurityTokenValidationException("Certificated was not issued by thrusted issuer")
         End If

@@ -40,10 +40,23 @@ Public Class SecurityTests
     Private Const Stranger As String = "MIICIDCCAYmgAwIBAgIUSrHPD1sbREnfj7rfLy3QQ2wwGG4wDQYJKoZIhvcNAQELBQAwIjERMA8GA1UEAwwIU3RyYW5nZXIxDTALBgNVBAoMBFRlc3QwHhcNMjYxMjE1MDEwNjMyWhcNMzYxMjEyMDEwNjMyWjAiMREwDwYDVQQDDAhTdHJhbmdlcjENMAsGA1UECgwEVGVzdDCBnzANBgkqhkiG9w0BAQEFAAOBjQAwgYkCgYEAsHtso8l4ryLZz2YJYxxh9SaFKrJpdr5D58Shqy/UeKbMwypo/vZ6tDNot+j35W4zlAARmYLhDytwtr82YlEImYsKJ4Tg6j+GLJAav8/a4CDGAfBA0ZTCVQ+mbfMeBrrjLc+99RPUttU7+hPp0xhm3LvBaaGpiwQpdqd08Tm7c3cCAwEAAaNTMFEwHQYDVR0OBBYEFFRdzSVLXAB2pH4Vkodvaw8Bgvn5MB8GA1UdIwQYMBaAFFRdzSVLXAB2pH4Vkodvaw8Bgvn5MA8GA1UdEwEB/wQFMAMBAf8wDQYJKoZIhvcNAQELBQADgYEAB5O0mHWmkuIKI61LOW8CzAlYk9iNs2xGystG/5rD/R5o5/0NunaCfRUzArYjqAlkCAu341QCS7y95N1MoHgBhU44Za2/hM97lq9D8HhR5frA4ucMRQpcnbK0W/C5BSadvOeyNvGdxfJMNEJcYnEwVkSY3/mZE5g/1tIFdbJ0Xzw="
 
     <Fact>
-    Public Sub MyX509Validator_AcceptsOnlyCertificatesIssuedToFendarenCA()
+    Public Sub MyX509Validator_AcceptsOnlyATrustedCertificateIssuedToFendarenCA()
         Dim validator As New MyX509Validator()
-        validator.Validate(New X509Certificate2(Convert.FromBase64String(FendarenCA)))
+        Dim fendaren As New X509Certificate2(Convert.FromBase64String(FendarenCA))
+        Dim strangers As New X509Certificate2(Convert.FromBase64String(Stranger))
         Assert.Throws(Of ArgumentNullException)(Sub() validator.Validate(Nothing))
-        Assert.Throws(Of SecurityTokenValidationException)(Sub() validator.Validate(New X509Certificate2(Convert.FromBase64String(Stranger))))
+        ' a self-signed FendarenCA that this machine does not trust
+        Assert.ThrowsAny(Of SystemException)(Sub() validator.Validate(fendaren))
+        Dim roots As New X509Store(StoreName.Root, StoreLocation.CurrentUser)
+        roots.Open(OpenFlags.ReadWrite)
+        Dim trusted As New X509Certificate2Collection({fendaren, strangers})
+        roots.AddRange(trusted)
+        Try
+            validator.Validate(fendaren)
+            Assert.Throws(Of SecurityTokenValidationException)(Sub() validator.Validate(strangers))
+        Finally
+            roots.RemoveRange(trusted)
+            roots.Close()
+        End Try
     End Sub
 End Class
