@@ -20,7 +20,7 @@ Public Class FendarenServices
     Public Shared RadarReportService As RS_RadarReport.RadarReportServiceClient
     Public Shared UtilityService As RS_Utility.UtilityServiceClient
     Public Shared CTM_WCFService As CTM_WCFService.EmailServiceClient
-    Private Shared C As ClientCredentials = New ClientCredentials()
+    Private Shared EndpointCredentials As ClientCredentials = New ClientCredentials()
 
     Private Shared Function ValidateRemoteCertificate(ByVal sender As Object,
                                     ByVal certificate As System.Security.Cryptography.X509Certificates.X509Certificate,
@@ -44,13 +44,13 @@ Public Class FendarenServices
             End If
 
             Dim BindingWithSecurity As New CustomBinding()
-            Dim ValueFlowBindingElement As New TransactionFlowBindingElement()
-            BindingWithSecurity.Elements.Add(ValueFlowBindingElement)
+            Dim transactionFlowElement As New TransactionFlowBindingElement()
+            BindingWithSecurity.Elements.Add(transactionFlowElement)
             Dim userNameElement As SymmetricSecurityBindingElement = SecurityBindingElement.CreateUserNameForSslBindingElement()
             userNameElement.MessageSecurityVersion = MessageSecurityVersion.WSSecurity11WSTrustFebruary2005WSSecureConversationFebruary2005WSSecurityPolicy11BasicSecurityProfile10
-            Dim sslElement As SymmetricSecurityBindingElement = SecurityBindingElement.CreateSecureConversationBindingElement(userNameElement)
-            sslElement.MessageSecurityVersion = MessageSecurityVersion.WSSecurity11WSTrustFebruary2005WSSecureConversationFebruary2005WSSecurityPolicy11BasicSecurityProfile10
-            BindingWithSecurity.Elements.Add(sslElement)
+            Dim secureConversationElement As SymmetricSecurityBindingElement = SecurityBindingElement.CreateSecureConversationBindingElement(userNameElement)
+            secureConversationElement.MessageSecurityVersion = MessageSecurityVersion.WSSecurity11WSTrustFebruary2005WSSecureConversationFebruary2005WSSecurityPolicy11BasicSecurityProfile10
+            BindingWithSecurity.Elements.Add(secureConversationElement)
             BindingWithSecurity.CloseTimeout = TimeSpan.FromMinutes(10)
             BindingWithSecurity.SendTimeout = TimeSpan.FromMinutes(60)
             BindingWithSecurity.OpenTimeout = TimeSpan.FromMinutes(10)
@@ -59,20 +59,20 @@ Public Class FendarenServices
             Dim gzip As New GZipMessageEncodingBindingElement(New BinaryMessageEncodingBindingElement())
             BindingWithSecurity.Elements.Add(gzip)
             ' Add HTTP or HTTPS transport.
-            Dim htt As New HttpTransportBindingElement
+            Dim httpTransport As New HttpTransportBindingElement
             Dim baseHttpBinding As HttpBindingBase
             If _HttpsEnabled = True Then
-                htt = New HttpsTransportBindingElement
+                httpTransport = New HttpsTransportBindingElement
                 baseHttpBinding = New BasicHttpsBinding
             Else
                 baseHttpBinding = New BasicHttpBinding
             End If
-            htt.MaxReceivedMessageSize = Int32.MaxValue
-            BindingWithSecurity.Elements.Add(htt)
+            httpTransport.MaxReceivedMessageSize = Int32.MaxValue
+            BindingWithSecurity.Elements.Add(httpTransport)
             baseHttpBinding.MaxReceivedMessageSize = Int32.MaxValue
 
-            C.ServiceCertificate.Authentication.CertificateValidationMode = System.ServiceModel.Security.X509CertificateValidationMode.Custom
-            C.ServiceCertificate.Authentication.CustomCertificateValidator = New MyX509Validator
+            EndpointCredentials.ServiceCertificate.Authentication.CertificateValidationMode = System.ServiceModel.Security.X509CertificateValidationMode.Custom
+            EndpointCredentials.ServiceCertificate.Authentication.CustomCertificateValidator = New MyX509Validator
 
             SecurityService = New RS_Security.SecurityServiceClient(baseHttpBinding, New EndpointAddress(BaseWebServiceAddress & "/SecurityService.svc"))
             AddBehaviour(SecurityService.Endpoint)
@@ -89,10 +89,10 @@ Public Class FendarenServices
             UtilityService = New RS_Utility.UtilityServiceClient(BindingWithSecurity, New ServiceModel.EndpointAddress(New Uri(BaseWebServiceAddress & "/UtilityService.svc"), EndpointIdentity.CreateDnsIdentity("FendarenCA")))
             AddBehaviour(UtilityService.Endpoint)
 
-            Dim baseHttpBinding_2 As BasicHttpBinding
-            baseHttpBinding_2 = New BasicHttpBinding
-            baseHttpBinding_2.MaxReceivedMessageSize = Int32.MaxValue
-            CTM_WCFService = New CTM_WCFService.EmailServiceClient(baseHttpBinding_2, New EndpointAddress(If(System.Configuration.ConfigurationManager.AppSettings("CTM_WCFServiceAddress"), "http://203.0.113.10/CTM_WCF/EmailService.svc")))
+            Dim emailHttpBinding As BasicHttpBinding
+            emailHttpBinding = New BasicHttpBinding
+            emailHttpBinding.MaxReceivedMessageSize = Int32.MaxValue
+            CTM_WCFService = New CTM_WCFService.EmailServiceClient(emailHttpBinding, New EndpointAddress(If(System.Configuration.ConfigurationManager.AppSettings("CTM_WCFServiceAddress"), "http://203.0.113.10/CTM_WCF/EmailService.svc")))
 
         Catch ex As Exception
             Throw
@@ -113,7 +113,7 @@ Public Class FendarenServices
                 End Try
             End Try
         End Try
-        EP.Behaviors.Add(C.Clone())
+        EP.Behaviors.Add(EndpointCredentials.Clone())
         EP.Behaviors.Add(New HeaderBehaviorExtension())
     End Sub
 
