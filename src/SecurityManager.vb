@@ -52,9 +52,9 @@ Public Class SecurityManager
     Public Shared Function RsaAesEncrypt(ByVal data As String) As String
         Dim rsa As RSA = New RSACryptoServiceProvider()
         rsa.FromXmlString(_publicEncryptionkey)
-        Dim utf8Data As Byte() = (New UnicodeEncoding()).GetBytes(data)
+        Dim dataBytes As Byte() = (New UnicodeEncoding()).GetBytes(data)
         Dim aesProvider As SymmetricAlgorithm = Aes.Create()
-        Dim encryptedBytes As Byte() = aesProvider.CreateEncryptor().TransformFinalBlock(utf8Data, 0, utf8Data.Length)
+        Dim encryptedBytes As Byte() = aesProvider.CreateEncryptor().TransformFinalBlock(dataBytes, 0, dataBytes.Length)
         Dim encryptedAesKey As Byte() = New RSAPKCS1KeyExchangeFormatter(rsa).CreateKeyExchange(aesProvider.Key)
         Dim encryptedPackage As Byte() = New Byte(encryptedAesKey.Length + aesProvider.IV.Length + encryptedBytes.Length - 1) {}
         System.Buffer.BlockCopy(encryptedAesKey, 0, encryptedPackage, 0, encryptedAesKey.Length)
