@@ -1153,7 +1153,7 @@ Public Class ClassExcelFunction
             basicHttpBinding.Security.Mode = System.ServiceModel.BasicHttpSecurityMode.None
         End If
 
-        basicHttpBinding.MaxReceivedMessageSize = 2147483647L
+        basicHttpBinding.MaxReceivedMessageSize = Int32.MaxValue
         basicHttpBinding.Security.Transport.ClientCredentialType = System.ServiceModel.HttpClientCredentialType.None
         basicHttpBinding.CloseTimeout = TimeSpan.FromMinutes(15)
         basicHttpBinding.SendTimeout = TimeSpan.FromMinutes(15)
