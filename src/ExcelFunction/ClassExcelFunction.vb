@@ -767,7 +767,7 @@ Public Class ClassExcelFunction
             End If
 
             If dsResults.Tables(0).Rows.Count > 0 Then
-                Return CStr(dsResults.Tables(0).Rows(0).Item(0).ToString)
+                Return dsResults.Tables(0).Rows(0).Item(0).ToString
             End If
 
             Return ""
