@@ -4,7 +4,7 @@ Imports Xunit
 Public Class QueryTests
     Inherits JobTest
 
-    Private Const Funds As String = "SELECT qFundCode, FundName FROM aaAAAFundSdf ORDER BY qFundCode"
+    Private Const FundsQuery As String = "SELECT qFundCode, FundName FROM aaAAAFundSdf ORDER BY qFundCode"
 
     Public Sub New(server As FendarenFixture)
         MyBase.New(server)
@@ -40,7 +40,7 @@ Public Class QueryTests
     <InlineData(FendarenFixture.Wcf)>
     Public Sub GeneralImport_WritesTheHeaderAndRows(url As String)
         Connect(url)
-        Assert.Equal(5, ClassExcelFunction.GeneralImport(Funds, "Sheet1", 2, 3, True))
+        Assert.Equal(5, ClassExcelFunction.GeneralImport(FundsQuery, "Sheet1", 2, 3, True))
         Assert.Equal("qfundcode", Cell("Sheet1", 2, 3).ToLower())
         Assert.Equal("fundname", Cell("Sheet1", 2, 4).ToLower())
         Assert.Equal("BD01", Cell("Sheet1", 3, 3))
@@ -51,7 +51,7 @@ Public Class QueryTests
     <Fact>
     Public Sub GeneralImport_WithoutHeaderAtRowAndColumn0_StartsAtTheFirstCell()
         Connect(FendarenFixture.Api)
-        Assert.Equal(5, ClassExcelFunction.GeneralImport(Funds, "Sheet1", 0, 0, False))
+        Assert.Equal(5, ClassExcelFunction.GeneralImport(FundsQuery, "Sheet1", 0, 0, False))
         Assert.Equal("BD01", Cell("Sheet1", 1, 1))
         Assert.Equal("Income Bond Fund", Cell("Sheet1", 1, 2))
     End Sub
@@ -69,7 +69,7 @@ Public Class QueryTests
     <InlineData(FendarenFixture.Wcf)>
     Public Sub ImportHeaderOnly_WritesOnlyTheColumnNames(url As String)
         Connect(url)
-        ClassExcelFunction.ImportHeaderOnly(Funds, "Import", 4, 2)
+        ClassExcelFunction.ImportHeaderOnly(FundsQuery, "Import", 4, 2)
         Assert.Equal("qfundcode", Cell("Import", 4, 2).ToLower())
         Assert.Equal("fundname", Cell("Import", 4, 3).ToLower())
         Assert.Equal("", Cell("Import", 5, 2))
