@@ -10,7 +10,7 @@ FROM (VALUES ('alice', 'Alice Tan', 'Blue#Fox7', 'alice@fendaren.test', 'Active'
              ('bob', 'Bob Ng', 'Bolt#9xy', 'bob@fendaren.test', 'Locked'),
              ('carol', 'Carol Wong', 'Calm&Sky6', 'carol@fendaren.test', 'Inactive')) v (u, n, p, e, s);
 
--- alice's earlier password Gold#Ring5 and her current one
+-- alice's earlier password Gold#Ring5 and her current one; dave's current one
 INSERT INTO _UserPasswordHst (U_ID, Password, KeyInDate)
 SELECT u, encode(sha256(convert_to(u || p, 'UTF8')), 'base64'), d
 FROM (VALUES ('alice', 'Gold#Ring5', timestamp '2023-10-02 09:00'),
