@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-'The rest of the typed DsProGenFo dataset that DsProGenFo.Designer.vb and DsProGenFo.2.Designer.vb
+'The rest of the typed DsProGenFo dataset that DsProGenFo.Designer.vb and DsProGenFo.FoCTMPositionTrn.Designer.vb
 'begin: the dataset, the FoAAAInstructionTrn and FoCTMPositionTrn constructors, rows and row events,
 'and the tables that the CommonService and UtilityService clients pass through (no columns).
 Namespace RS_Utility
