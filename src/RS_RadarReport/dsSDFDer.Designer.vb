@@ -1,3 +1,4 @@
+Option Compare Text
 Option Strict Off
 Option Explicit On
 
@@ -5,70 +6,128 @@ Namespace RS_RadarReport
 Partial Public Class dsSDFDer
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class pvaaDerSecurityPDFSelectDataTable
-        Inherits Global.System.Data.TypedTableBase(Of pvaaDerSecurityPDFSelectRow)
+    Partial Public Class aaDerSecurityPdfDataTable
+        Inherits Global.System.Data.TypedTableBase(Of aaDerSecurityPdfRow)
+        
+        ''' <summary>
+        ''' Typed table with one derivative per row, keyed by qDerLink. Each field holds the
+        ''' DataColumn of the same name, assigned either by InitClass, which creates the columns, or
+        ''' by InitVars, which finds them by name.
+        ''' </summary>
+        Private columnqDerLink As Global.System.Data.DataColumn
+        
+        Private columnqStockCode As Global.System.Data.DataColumn
+        
+        Private columnqDerType As Global.System.Data.DataColumn
+        
+        Private columnqCPCode As Global.System.Data.DataColumn
+        
+        Private columnExchange As Global.System.Data.DataColumn
+        
+        Private columnMaturityDate As Global.System.Data.DataColumn
+        
+        Private columnfPriceMultiple As Global.System.Data.DataColumn
+        
+        Private columniContractMultiple As Global.System.Data.DataColumn
+        
+        Private columnmnSpotMthDep As Global.System.Data.DataColumn
+        
+        Private columnmnBackMthDep As Global.System.Data.DataColumn
+        
+        Private columnmnSpreadDep As Global.System.Data.DataColumn
+        
+        Private columnmnClearingFee As Global.System.Data.DataColumn
+        
+        Private columniMaxContractLimit As Global.System.Data.DataColumn
+        
+        Private columnvaOptType_PutCall As Global.System.Data.DataColumn
+        
+        Private columnvaOptType_AE As Global.System.Data.DataColumn
+        
+        Private columnfStrikePrice As Global.System.Data.DataColumn
+        
+        Private columnvaLinkedAsset As Global.System.Data.DataColumn
+        
+        Private columnfIntRate As Global.System.Data.DataColumn
+        
+        Private columndtLCD As Global.System.Data.DataColumn
+        
+        Private columndtNCD As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+        
+        Private columnvaFloatIndex As Global.System.Data.DataColumn
+        
+        Private columniFrecuency As Global.System.Data.DataColumn
+        
+        Private columnBasis As Global.System.Data.DataColumn
+        
+        Private columnqFloatCurrency As Global.System.Data.DataColumn
+        
+        Private columniCalcMethod As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyPair As Global.System.Data.DataColumn
+        
+        ''' <summary>
+        ''' These four events pass the row already cast to aaDerSecurityPdfRow, together with its
+        ''' DataRowAction. The On overrides below raise them after the base table's own events.
+        ''' </summary>
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event aaDerSecurityPdfRowChanging As aaDerSecurityPdfRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event aaDerSecurityPdfRowChanged As aaDerSecurityPdfRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event aaDerSecurityPdfRowDeleting As aaDerSecurityPdfRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event aaDerSecurityPdfRowDeleted As aaDerSecurityPdfRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            ' Binds the typed fields by name to columns that already exist in the base collection,
+            ' instead of creating them. A name not found in the collection leaves its field
+            ' Nothing, and code reading that field then gets Nothing.
+            Me.columnqDerLink = MyBase.Columns("qDerLink")
+            Me.columnqStockCode = MyBase.Columns("qStockCode")
+            Me.columnqDerType = MyBase.Columns("qDerType")
+            Me.columnqCPCode = MyBase.Columns("qCPCode")
+            Me.columnExchange = MyBase.Columns("Exchange")
+            Me.columnMaturityDate = MyBase.Columns("MaturityDate")
+            Me.columnfPriceMultiple = MyBase.Columns("fPriceMultiple")
+            Me.columniContractMultiple = MyBase.Columns("iContractMultiple")
+            Me.columnmnSpotMthDep = MyBase.Columns("mnSpotMthDep")
+            Me.columnmnBackMthDep = MyBase.Columns("mnBackMthDep")
+            Me.columnmnSpreadDep = MyBase.Columns("mnSpreadDep")
+            Me.columnmnClearingFee = MyBase.Columns("mnClearingFee")
+            Me.columniMaxContractLimit = MyBase.Columns("iMaxContractLimit")
+            Me.columnvaOptType_PutCall = MyBase.Columns("vaOptType_PutCall")
+            Me.columnvaOptType_AE = MyBase.Columns("vaOptType_AE")
+            Me.columnfStrikePrice = MyBase.Columns("fStrikePrice")
+            Me.columnvaLinkedAsset = MyBase.Columns("vaLinkedAsset")
+            Me.columnfIntRate = MyBase.Columns("fIntRate")
+            Me.columndtLCD = MyBase.Columns("dtLCD")
+            Me.columndtNCD = MyBase.Columns("dtNCD")
+            Me.columnqCurrencyCode = MyBase.Columns("qCurrencyCode")
+            Me.columnvaFloatIndex = MyBase.Columns("vaFloatIndex")
+            Me.columniFrecuency = MyBase.Columns("iFrecuency")
+            Me.columnBasis = MyBase.Columns("Basis")
+            Me.columnqFloatCurrency = MyBase.Columns("qFloatCurrency")
+            Me.columniCalcMethod = MyBase.Columns("iCalcMethod")
+            Me.columnqCurrencyPair = MyBase.Columns("qCurrencyPair")
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitClass()
-            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqStockCode)
-            Me.columnqEqtLink = New Global.System.Data.DataColumn("qEqtLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqEqtLink)
-            Me.columnqBndLink = New Global.System.Data.DataColumn("qBndLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqBndLink)
-            Me.columnqCshLink = New Global.System.Data.DataColumn("qCshLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqCshLink)
+            ' Columns are added in this order, which is the table's column order. InitVars finds
+            ' the same columns by name, so every name string here must match the one used there.
             Me.columnqDerLink = New Global.System.Data.DataColumn("qDerLink", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqDerLink)
-            Me.columnISINCode = New Global.System.Data.DataColumn("ISINCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnISINCode)
-            Me.columnqAssetClass = New Global.System.Data.DataColumn("qAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqAssetClass)
-            Me.columnComplianceAssetClass = New Global.System.Data.DataColumn("ComplianceAssetClass", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnComplianceAssetClass)
-            Me.columnStockName = New Global.System.Data.DataColumn("StockName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnStockName)
-            Me.columnDescription = New Global.System.Data.DataColumn("Description", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDescription)
-            Me.columnqProductType = New Global.System.Data.DataColumn("qProductType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqProductType)
-            Me.columnValMethod = New Global.System.Data.DataColumn("ValMethod", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnValMethod)
-            Me.columnIssuedSize = New Global.System.Data.DataColumn("IssuedSize", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIssuedSize)
-            Me.columnqIssuerCode = New Global.System.Data.DataColumn("qIssuerCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqIssuerCode)
-            Me.columnqKLSESector = New Global.System.Data.DataColumn("qKLSESector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqKLSESector)
-            Me.columnqIntSector = New Global.System.Data.DataColumn("qIntSector", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqIntSector)
-            Me.columnqAssetAccType = New Global.System.Data.DataColumn("qAssetAccType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqAssetAccType)
-            Me.columnStockCurrency = New Global.System.Data.DataColumn("StockCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnStockCurrency)
-            Me.columnqCountryID = New Global.System.Data.DataColumn("qCountryID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqCountryID)
-            Me.columnInactive = New Global.System.Data.DataColumn("Inactive", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnInactive)
-            Me.columnStockCycle = New Global.System.Data.DataColumn("StockCycle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnStockCycle)
-            Me.columnLowCostMV = New Global.System.Data.DataColumn("LowCostMV", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLowCostMV)
-            Me.columnListedFlag = New Global.System.Data.DataColumn("ListedFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnListedFlag)
-            Me.columnIslamicFlag = New Global.System.Data.DataColumn("IslamicFlag", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIslamicFlag)
-            Me.columnKeyInDate = New Global.System.Data.DataColumn("KeyInDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKeyInDate)
-            Me.columnKeyInBy = New Global.System.Data.DataColumn("KeyInBy", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnKeyInBy)
-            Me.columnRebatableFlag = New Global.System.Data.DataColumn("RebatableFlag", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRebatableFlag)
-            Me.columnRebateFeeRate = New Global.System.Data.DataColumn("RebateFeeRate", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRebateFeeRate)
-            Me.columnIDSource = New Global.System.Data.DataColumn("IDSource", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIDSource)
+            Me.columnqStockCode = New Global.System.Data.DataColumn("qStockCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqStockCode)
             Me.columnqDerType = New Global.System.Data.DataColumn("qDerType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqDerType)
             Me.columnqCPCode = New Global.System.Data.DataColumn("qCPCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -81,6 +140,8 @@ Partial Public Class dsSDFDer
             MyBase.Columns.Add(Me.columnfPriceMultiple)
             Me.columniContractMultiple = New Global.System.Data.DataColumn("iContractMultiple", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniContractMultiple)
+            ' The mn columns are Decimal and the f columns are Double. Deposit and fee amounts
+            ' keep exact decimal digits; multiples, strike and rate do not.
             Me.columnmnSpotMthDep = New Global.System.Data.DataColumn("mnSpotMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnmnSpotMthDep)
             Me.columnmnBackMthDep = New Global.System.Data.DataColumn("mnBackMthDep", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
@@ -107,68 +168,36 @@ Partial Public Class dsSDFDer
             MyBase.Columns.Add(Me.columndtNCD)
             Me.columnqCurrencyCode = New Global.System.Data.DataColumn("qCurrencyCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnqCurrencyCode)
-            Me.columnDerTypeDesc = New Global.System.Data.DataColumn("DerTypeDesc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDerTypeDesc)
             Me.columnvaFloatIndex = New Global.System.Data.DataColumn("vaFloatIndex", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnvaFloatIndex)
             Me.columniFrecuency = New Global.System.Data.DataColumn("iFrecuency", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniFrecuency)
-            Me.columnqFloatCurrency = New Global.System.Data.DataColumn("qFloatCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqFloatCurrency)
             Me.columnBasis = New Global.System.Data.DataColumn("Basis", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBasis)
-            Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnqCurrencyPair)
+            Me.columnqFloatCurrency = New Global.System.Data.DataColumn("qFloatCurrency", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqFloatCurrency)
+            ' iCalcMethod is a Short column, so values outside -32768 to 32767 cannot be stored,
+            ' unlike in the Integer columns beside it.
             Me.columniCalcMethod = New Global.System.Data.DataColumn("iCalcMethod", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columniCalcMethod)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqStockCode}, true))
-            Me.columnqStockCode.AllowDBNull = false
-            Me.columnqStockCode.Unique = true
-            Me.columnqStockCode.MaxLength = 50
-            Me.columnqEqtLink.AllowDBNull = false
-            Me.columnqEqtLink.MaxLength = 50
-            Me.columnqBndLink.AllowDBNull = false
-            Me.columnqBndLink.MaxLength = 50
-            Me.columnqCshLink.AllowDBNull = false
-            Me.columnqCshLink.MaxLength = 50
+            Me.columnqCurrencyPair = New Global.System.Data.DataColumn("qCurrencyPair", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnqCurrencyPair)
+            ' The final True makes qDerLink the table's primary key. Adding or editing a row so
+            ' that it repeats an existing qDerLink throws a ConstraintException while constraints
+            ' are enforced.
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnqDerLink}, true))
+            ' Every column here is set to reject DBNull, and none is given a default value. A new
+            ' row must therefore have all 27 values assigned before it is added, including the
+            ' option, rate and currency fields, whatever the derivative type. A missing value
+            ' throws NoNullAllowedException.
             Me.columnqDerLink.AllowDBNull = false
+            Me.columnqDerLink.Unique = true
+            ' MaxLength applies to string columns. A longer value is rejected with an
+            ' ArgumentException on assignment rather than truncated, so qDerLink and qStockCode
+            ' take at most 50 characters.
             Me.columnqDerLink.MaxLength = 50
-            Me.columnISINCode.AllowDBNull = false
-            Me.columnISINCode.MaxLength = 50
-            Me.columnqAssetClass.AllowDBNull = false
-            Me.columnqAssetClass.MaxLength = 10
-            Me.columnComplianceAssetClass.AllowDBNull = false
-            Me.columnComplianceAssetClass.MaxLength = 10
-            Me.columnStockName.AllowDBNull = false
-            Me.columnStockName.MaxLength = 50
-            Me.columnDescription.AllowDBNull = false
-            Me.columnDescription.MaxLength = 70
-            Me.columnqProductType.AllowDBNull = false
-            Me.columnqProductType.MaxLength = 3
-            Me.columnValMethod.AllowDBNull = false
-            Me.columnValMethod.MaxLength = 3
-            Me.columnIssuedSize.AllowDBNull = false
-            Me.columnqIssuerCode.AllowDBNull = false
-            Me.columnqIssuerCode.MaxLength = 20
-            Me.columnqKLSESector.AllowDBNull = false
-            Me.columnqIntSector.AllowDBNull = false
-            Me.columnqAssetAccType.AllowDBNull = false
-            Me.columnqAssetAccType.MaxLength = 3
-            Me.columnStockCurrency.AllowDBNull = false
-            Me.columnStockCurrency.MaxLength = 3
-            Me.columnqCountryID.AllowDBNull = false
-            Me.columnqCountryID.MaxLength = 2
-            Me.columnInactive.AllowDBNull = false
-            Me.columnStockCycle.AllowDBNull = false
-            Me.columnLowCostMV.AllowDBNull = false
-            Me.columnListedFlag.AllowDBNull = false
-            Me.columnIslamicFlag.AllowDBNull = false
-            Me.columnKeyInDate.AllowDBNull = false
-            Me.columnKeyInBy.AllowDBNull = false
-            Me.columnKeyInBy.MaxLength = 20
-            Me.columnRebatableFlag.AllowDBNull = false
-            Me.columnRebateFeeRate.AllowDBNull = false
-            Me.columnIDSource.AllowDBNull = false
+            Me.columnqStockCode.AllowDBNull = false
+            Me.columnqStockCode.MaxLength = 50
             Me.columnqDerType.AllowDBNull = false
             Me.columnqDerType.MaxLength = 3
             Me.columnqCPCode.AllowDBNull = false
@@ -186,6 +215,7 @@ Partial Public Class dsSDFDer
             Me.columnvaOptType_PutCall.AllowDBNull = false
             Me.columnvaOptType_PutCall.MaxLength = 3
             Me.columnvaOptType_AE.AllowDBNull = false
+            ' vaOptType_AE holds a single character. vaOptType_PutCall above allows 3.
             Me.columnvaOptType_AE.MaxLength = 1
             Me.columnfStrikePrice.AllowDBNull = false
             Me.columnvaLinkedAsset.AllowDBNull = false
@@ -195,52 +225,63 @@ Partial Public Class dsSDFDer
             Me.columndtNCD.AllowDBNull = false
             Me.columnqCurrencyCode.AllowDBNull = false
             Me.columnqCurrencyCode.MaxLength = 3
-            Me.columnDerTypeDesc.AllowDBNull = false
-            Me.columnDerTypeDesc.MaxLength = 50
             Me.columnvaFloatIndex.AllowDBNull = false
             Me.columnvaFloatIndex.MaxLength = 10
             Me.columniFrecuency.AllowDBNull = false
+            Me.columnBasis.AllowDBNull = false
             Me.columnqFloatCurrency.AllowDBNull = false
             Me.columnqFloatCurrency.MaxLength = 3
-            Me.columnBasis.AllowDBNull = false
-            Me.columnqCurrencyPair.AllowDBNull = false
-            Me.columnqCurrencyPair.MaxLength = 7
             Me.columniCalcMethod.AllowDBNull = false
+            Me.columnqCurrencyPair.AllowDBNull = false
+            ' qCurrencyPair allows 7 characters, while qCurrencyCode and qFloatCurrency allow 3.
+            Me.columnqCurrencyPair.MaxLength = 7
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function NewpvaaDerSecurityPDFSelectRow() As pvaaDerSecurityPDFSelectRow
-            Return CType(Me.NewRow,pvaaDerSecurityPDFSelectRow)
+        Public Function NewaaDerSecurityPdfRow() As aaDerSecurityPdfRow
+            ' The row comes back detached. It is not in Rows, and no constraint is checked against
+            ' it, until it is passed to Rows.Add. The cast holds because NewRowFromBuilder always
+            ' builds an aaDerSecurityPdfRow.
+            Return CType(Me.NewRow,aaDerSecurityPdfRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New pvaaDerSecurityPDFSelectRow(builder)
+            ' Every row this table creates goes through here. That is what lets
+            ' NewaaDerSecurityPdfRow and the event overrides cast rows to aaDerSecurityPdfRow
+            ' without failing.
+            Return New aaDerSecurityPdfRow(builder)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(pvaaDerSecurityPDFSelectRow)
+            ' Must name the same type that NewRowFromBuilder creates. The base uses it when it
+            ' creates arrays of rows.
+            Return GetType(aaDerSecurityPdfRow)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base handler runs first, so plain RowChanged subscribers are notified before the
+            ' typed event. The typed event arguments are allocated only when a subscriber exists.
             MyBase.OnRowChanged(e)
-            If (Not (Me.pvaaDerSecurityPDFSelectRowChangedEvent) Is Nothing) Then
-                RaiseEvent pvaaDerSecurityPDFSelectRowChanged(Me, New pvaaDerSecurityPDFSelectRowChangeEvent(CType(e.Row,pvaaDerSecurityPDFSelectRow), e.Action))
+            If (Not (Me.aaDerSecurityPdfRowChangedEvent) Is Nothing) Then
+                RaiseEvent aaDerSecurityPdfRowChanged(Me, New aaDerSecurityPdfRowChangeEvent(CType(e.Row,aaDerSecurityPdfRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' Changing handlers run before the change is applied. An exception thrown by a
+            ' subscriber propagates out of the edit.
             MyBase.OnRowChanging(e)
-            If (Not (Me.pvaaDerSecurityPDFSelectRowChangingEvent) Is Nothing) Then
-                RaiseEvent pvaaDerSecurityPDFSelectRowChanging(Me, New pvaaDerSecurityPDFSelectRowChangeEvent(CType(e.Row,pvaaDerSecurityPDFSelectRow), e.Action))
+            If (Not (Me.aaDerSecurityPdfRowChangingEvent) Is Nothing) Then
+                RaiseEvent aaDerSecurityPdfRowChanging(Me, New aaDerSecurityPdfRowChangeEvent(CType(e.Row,aaDerSecurityPdfRow), e.Action))
             End If
         End Sub
         
@@ -248,8 +289,8 @@ Partial Public Class dsSDFDer
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.pvaaDerSecurityPDFSelectRowDeletedEvent) Is Nothing) Then
-                RaiseEvent pvaaDerSecurityPDFSelectRowDeleted(Me, New pvaaDerSecurityPDFSelectRowChangeEvent(CType(e.Row,pvaaDerSecurityPDFSelectRow), e.Action))
+            If (Not (Me.aaDerSecurityPdfRowDeletedEvent) Is Nothing) Then
+                RaiseEvent aaDerSecurityPdfRowDeleted(Me, New aaDerSecurityPdfRowChangeEvent(CType(e.Row,aaDerSecurityPdfRow), e.Action))
             End If
         End Sub
         
@@ -257,29 +298,40 @@ Partial Public Class dsSDFDer
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.pvaaDerSecurityPDFSelectRowDeletingEvent) Is Nothing) Then
-                RaiseEvent pvaaDerSecurityPDFSelectRowDeleting(Me, New pvaaDerSecurityPDFSelectRowChangeEvent(CType(e.Row,pvaaDerSecurityPDFSelectRow), e.Action))
+            If (Not (Me.aaDerSecurityPdfRowDeletingEvent) Is Nothing) Then
+                RaiseEvent aaDerSecurityPdfRowDeleting(Me, New aaDerSecurityPdfRowChangeEvent(CType(e.Row,aaDerSecurityPdfRow), e.Action))
             End If
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Sub RemovepvaaDerSecurityPDFSelectRow(ByVal row As pvaaDerSecurityPDFSelectRow)
+        Public Sub RemoveaaDerSecurityPdfRow(ByVal row As aaDerSecurityPdfRow)
+            ' Rows.Remove drops the row outright instead of marking it Deleted. Unlike the row's
+            ' Delete, it leaves no pending deletion behind in the table.
             Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            ' Builds the type a serializer sees for this table. It is a sequence of two wildcards
+            ' plus two fixed attributes that name the dataset namespace and this table's type
+            ' name.
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            ' A whole new dsSDFDer is built only to read its Namespace and its serializable
+            ' schema. Nothing else from it is kept.
             Dim ds As dsSDFDer = New dsSDFDer()
+            ' First wildcard: zero or more elements from the XML Schema namespace, validated
+            ' laxly. Decimal.MaxValue as MaxOccurs stands for unbounded.
             Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any1.Namespace = "http://www.w3.org/2001/XMLSchema"
             any1.MinOccurs = New Decimal(0)
             any1.MaxOccurs = Decimal.MaxValue
             any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
             sequence.Items.Add(any1)
+            ' Second wildcard: at least one element from the diffgram namespace. MaxOccurs is left
+            ' at its default of 1.
             Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
             any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
             any2.MinOccurs = New Decimal(1)
@@ -291,21 +343,32 @@ Partial Public Class dsSDFDer
             type.Attributes.Add(attribute1)
             Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
             attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "pvaaDerSecurityPDFSelectDataTable"
+            ' This string must equal the class name. Renaming the class without changing it leaves
+            ' the schema naming a type that does not exist.
+            attribute2.FixedValue = "aaDerSecurityPdfDataTable"
             type.Attributes.Add(attribute2)
             type.Particle = sequence
+            ' Before the dataset schema is added, xs is searched for a schema already registered
+            ' under the same target namespace whose serialized bytes match it. On a match the type
+            ' is returned without adding, so repeated calls do not add the same schema again.
             Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
             If xs.Contains(dsSchema.TargetNamespace) Then
                 Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
                 Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
                 Try 
                     Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    ' s1 is written once and then reused for every candidate schema in the
+                    ' namespace.
                     dsSchema.Write(s1)
                     Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
                     Do While schemas.MoveNext
                         schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' s2 is cleared before each candidate so that bytes left from a longer
+                        ' earlier schema cannot trail into this comparison.
                         s2.SetLength(0)
                         schema.Write(s2)
+                        ' Schemas of unequal length skip the byte loop entirely. Only same-length
+                        ' schemas are compared, starting from position 0 in both streams.
                         If (s1.Length = s2.Length) Then
                             s1.Position = 0
                             s2.Position = 0
@@ -322,6 +385,8 @@ Partial Public Class dsSDFDer
                         
                     Loop
                 Finally
+                    ' Both streams are closed on every path, including the early Return from
+                    ' inside the loop.
                     If (Not (s1) Is Nothing) Then
                         s1.Close
                     End If
@@ -330,199 +395,427 @@ Partial Public Class dsSDFDer
                     End If
                 End Try
             End If
+            ' Reached when xs holds no schema for the target namespace, or none of the ones it
+            ' holds matched.
             xs.Add(dsSchema)
             Return type
         End Function
     End Class
     
     '''<summary>
-    '''Represents strongly named DataRow class.
+    '''Represents the strongly named DataTable class.
     '''</summary>
-    Public Class aaDerTypeSdfRow
-        Inherits Global.System.Data.DataRow
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class pvaaDerSecurityPDFSelectDataTable
+        Inherits Global.System.Data.TypedTableBase(Of pvaaDerSecurityPDFSelectRow)
         
-        Private tableaaDerTypeSdf As aaDerTypeSdfDataTable
+        ''' <summary>
+        ''' Column references for the combined view. qEqtLink, qBndLink, qCshLink and qDerLink sit
+        ''' side by side, followed by general security columns, then the derivative columns of
+        ''' aaDerSecurityPdfDataTable plus DerTypeDesc.
+        ''' </summary>
+        Private columnqStockCode As Global.System.Data.DataColumn
+        
+        Private columnqEqtLink As Global.System.Data.DataColumn
+        
+        Private columnqBndLink As Global.System.Data.DataColumn
+        
+        Private columnqCshLink As Global.System.Data.DataColumn
+        
+        Private columnqDerLink As Global.System.Data.DataColumn
+        
+        Private columnISINCode As Global.System.Data.DataColumn
+        
+        Private columnqAssetClass As Global.System.Data.DataColumn
+        
+        Private columnComplianceAssetClass As Global.System.Data.DataColumn
+        
+        Private columnStockName As Global.System.Data.DataColumn
+        
+        Private columnDescription As Global.System.Data.DataColumn
+        
+        Private columnqProductType As Global.System.Data.DataColumn
+        
+        Private columnValMethod As Global.System.Data.DataColumn
+        
+        Private columnIssuedSize As Global.System.Data.DataColumn
+        
+        Private columnqIssuerCode As Global.System.Data.DataColumn
+        
+        Private columnqKLSESector As Global.System.Data.DataColumn
+        
+        Private columnqIntSector As Global.System.Data.DataColumn
+        
+        Private columnqAssetAccType As Global.System.Data.DataColumn
+        
+        Private columnStockCurrency As Global.System.Data.DataColumn
+        
+        Private columnqCountryID As Global.System.Data.DataColumn
+        
+        Private columnInactive As Global.System.Data.DataColumn
+        
+        Private columnStockCycle As Global.System.Data.DataColumn
+        
+        Private columnLowCostMV As Global.System.Data.DataColumn
+        
+        Private columnListedFlag As Global.System.Data.DataColumn
+        
+        Private columnIslamicFlag As Global.System.Data.DataColumn
+        
+        Private columnKeyInDate As Global.System.Data.DataColumn
+        
+        Private columnKeyInBy As Global.System.Data.DataColumn
+        
+        Private columnRebatableFlag As Global.System.Data.DataColumn
+        
+        Private columnRebateFeeRate As Global.System.Data.DataColumn
+        
+        Private columnIDSource As Global.System.Data.DataColumn
+        
+        Private columnqDerType As Global.System.Data.DataColumn
+        
+        Private columnqCPCode As Global.System.Data.DataColumn
+        
+        Private columnExchange As Global.System.Data.DataColumn
+        
+        Private columnMaturityDate As Global.System.Data.DataColumn
+        
+        Private columnfPriceMultiple As Global.System.Data.DataColumn
+        
+        Private columniContractMultiple As Global.System.Data.DataColumn
+        
+        Private columnmnSpotMthDep As Global.System.Data.DataColumn
+        
+        Private columnmnBackMthDep As Global.System.Data.DataColumn
+        
+        Private columnmnSpreadDep As Global.System.Data.DataColumn
+        
+        Private columnmnClearingFee As Global.System.Data.DataColumn
+        
+        Private columniMaxContractLimit As Global.System.Data.DataColumn
+        
+        Private columnvaOptType_PutCall As Global.System.Data.DataColumn
+        
+        Private columnvaOptType_AE As Global.System.Data.DataColumn
+        
+        Private columnfStrikePrice As Global.System.Data.DataColumn
+        
+        Private columnvaLinkedAsset As Global.System.Data.DataColumn
+        
+        Private columnfIntRate As Global.System.Data.DataColumn
+        
+        Private columndtLCD As Global.System.Data.DataColumn
+        
+        Private columndtNCD As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyCode As Global.System.Data.DataColumn
+        
+        Private columnDerTypeDesc As Global.System.Data.DataColumn
+        
+        Private columnvaFloatIndex As Global.System.Data.DataColumn
+        
+        Private columniFrecuency As Global.System.Data.DataColumn
+        
+        Private columnqFloatCurrency As Global.System.Data.DataColumn
+        
+        Private columnBasis As Global.System.Data.DataColumn
+        
+        Private columnqCurrencyPair As Global.System.Data.DataColumn
+        
+        Private columniCalcMethod As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableaaDerTypeSdf = CType(Me.Table,aaDerTypeSdfDataTable)
+        Public Sub New()
+            MyBase.New
+            ' The table name is fixed here. Code that looks this table up by name must use exactly
+            ' pvaaDerSecurityPDFSelect.
+            Me.TableName = "pvaaDerSecurityPDFSelect"
+            ' BeginInit and EndInit bracket InitClass, so constraints and expressions are applied
+            ' only once all columns exist.
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qDerType() As String
-            Get
-                Return CType(Me(Me.tableaaDerTypeSdf.qDerTypeColumn),String)
-            End Get
-            Set
-                Me(Me.tableaaDerTypeSdf.qDerTypeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property DerTypeDesc() As String
-            Get
-                Return CType(Me(Me.tableaaDerTypeSdf.DerTypeDescColumn),String)
-            End Get
-            Set
-                Me(Me.tableaaDerTypeSdf.DerTypeDescColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInDate() As Date
-            Get
-                Return CType(Me(Me.tableaaDerTypeSdf.KeyInDateColumn),Date)
-            End Get
-            Set
-                Me(Me.tableaaDerTypeSdf.KeyInDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property KeyInBy() As String
-            Get
-                Return CType(Me(Me.tableaaDerTypeSdf.KeyInByColumn),String)
-            End Get
-            Set
-                Me(Me.tableaaDerTypeSdf.KeyInByColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Function GetaaDerSecurityPdfRows() As aaDerSecurityPdfRow()
-            If (Me.Table.ChildRelations("FK_aaDerSecurityPdf_aaDerTypeSdf") Is Nothing) Then
-                Return New aaDerSecurityPdfRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_aaDerSecurityPdf_aaDerTypeSdf")),aaDerSecurityPdfRow())
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            ' Copies only table-level settings from the given table. No columns and no rows are
+            ' taken from it.
+            MyBase.New
+            Me.TableName = table.TableName
+            ' CaseSensitive, Locale and Namespace are set only when they differ from the
+            ' dataset's. Setting one explicitly stops the table from following later changes to
+            ' the dataset's value. table.DataSet must not be Nothing, or these comparisons throw.
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
             End If
-        End Function
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Public Class aaDerCurHedgeRatioSdfRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableaaDerCurHedgeRatioSdf As aaDerCurHedgeRatioSdfDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableaaDerCurHedgeRatioSdf = CType(Me.Table,aaDerCurHedgeRatioSdfDataTable)
+            ' Locales are compared by their names through ToString rather than by reference.
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qFundCode() As String
-            Get
-                Return CType(Me(Me.tableaaDerCurHedgeRatioSdf.qFundCodeColumn),String)
-            End Get
-            Set
-                Me(Me.tableaaDerCurHedgeRatioSdf.qFundCodeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property HedgeCurrency() As String
-            Get
-                Return CType(Me(Me.tableaaDerCurHedgeRatioSdf.HedgeCurrencyColumn),String)
-            End Get
-            Set
-                Me(Me.tableaaDerCurHedgeRatioSdf.HedgeCurrencyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MinHedgeRatio() As Double
-            Get
-                Return CType(Me(Me.tableaaDerCurHedgeRatioSdf.MinHedgeRatioColumn),Double)
-            End Get
-            Set
-                Me(Me.tableaaDerCurHedgeRatioSdf.MinHedgeRatioColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property MaxHedgeRatio() As Double
-            Get
-                Return CType(Me(Me.tableaaDerCurHedgeRatioSdf.MaxHedgeRatioColumn),Double)
-            End Get
-            Set
-                Me(Me.tableaaDerCurHedgeRatioSdf.MaxHedgeRatioColumn) = value
-            End Set
-        End Property
-    End Class
-    
-    '''<summary>
-    '''Represents strongly named DataRow class.
-    '''</summary>
-    Partial Public Class aaAAAFwdCurveHstRow
-        Inherits Global.System.Data.DataRow
-        
-        Private tableaaAAAFwdCurveHst As aaAAAFwdCurveHstDataTable
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
-            MyBase.New(rb)
-            Me.tableaaAAAFwdCurveHst = CType(Me.Table,aaAAAFwdCurveHstDataTable)
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            ' The base restores the columns from the serialized data, and InitVars then binds the
+            ' typed fields to them. InitClass is not run, since adding the columns again would
+            ' clash with the restored names.
+            MyBase.New(info, context)
+            Me.InitVars
         End Sub
         
+        ''' <summary>
+        ''' Each Column property returns the field as bound. Before InitClass or InitVars has run
+        ''' for this table, it returns Nothing.
+        ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ValueDate() As Date
+        Public ReadOnly Property qStockCodeColumn() As Global.System.Data.DataColumn
             Get
-                Return CType(Me(Me.tableaaAAAFwdCurveHst.ValueDateColumn),Date)
+                Return Me.columnqStockCode
             End Get
-            Set
-                Me(Me.tableaaAAAFwdCurveHst.ValueDateColumn) = value
-            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property qCurrencyPair() As String
+        Public ReadOnly Property qEqtLinkColumn() As Global.System.Data.DataColumn
             Get
-                Return CType(Me(Me.tableaaAAAFwdCurveHst.qCurrencyPairColumn),String)
+                Return Me.columnqEqtLink
             End Get
-            Set
-                Me(Me.tableaaAAAFwdCurveHst.qCurrencyPairColumn) = value
-            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Day() As Integer
+        Public ReadOnly Property qBndLinkColumn() As Global.System.Data.DataColumn
             Get
-                Return CType(Me(Me.tableaaAAAFwdCurveHst.DayColumn),Integer)
+                Return Me.columnqBndLink
             End Get
-            Set
-                Me(Me.tableaaAAAFwdCurveHst.DayColumn) = value
-            End Set
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Source() As Short
+        Public ReadOnly Property qCshLinkColumn() As Global.System.Data.DataColumn
             Get
-                Return CType(Me(Me.tableaaAAAFwdCurveHst.SourceColumn),Short)
+                Return Me.columnqCshLink
             End Get
-            Set
-                Me(Me.tableaaAAAFwdCurveHst.SourceColumn) = value
-            End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qDerLinkColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqDerLink
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ISINCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISINCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qAssetClassColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAssetClass
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ComplianceAssetClassColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComplianceAssetClass
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StockNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property DescriptionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescription
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qProductTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqProductType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ValMethodColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValMethod
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IssuedSizeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIssuedSize
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qIssuerCodeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqIssuerCode
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qKLSESectorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqKLSESector
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qIntSectorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqIntSector
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qAssetAccTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqAssetAccType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StockCurrencyColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockCurrency
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property qCountryIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnqCountryID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property InactiveColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInactive
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property StockCycleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockCycle
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property LowCostMVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLowCostMV
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property ListedFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnListedFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property IslamicFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIslamicFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property KeyInDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property KeyInByColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnKeyInBy
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RebatableFlagColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRebatableFlag
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public ReadOnly Property RebateFeeRateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRebateFeeRate
+            End Get
+        End Property
+        
+        ''' <summary>
+        ''' Same pattern as the aaDerSecurityPdf events: handlers receive the row already cast to
+        ''' pvaaDerSecurityPDFSelectRow along with its action.
+        ''' </summary>
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvaaDerSecurityPDFSelectRowChanging As pvaaDerSecurityPDFSelectRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvaaDerSecurityPDFSelectRowChanged As pvaaDerSecurityPDFSelectRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvaaDerSecurityPDFSelectRowDeleting As pvaaDerSecurityPDFSelectRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Event pvaaDerSecurityPDFSelectRowDeleted As pvaaDerSecurityPDFSelectRowChangeEventHandler
         
     End Class
     
