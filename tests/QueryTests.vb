@@ -56,10 +56,12 @@ Public Class QueryTests
         Assert.Equal("Income Bond Fund", Cell("Sheet1", 1, 2))
     End Sub
 
-    <Fact>
-    Public Sub GeneralImport_RefusesADelete()
+    <Theory>
+    <InlineData("DELETE FROM aaAAAFundSdf")>
+    <InlineData("DROP TABLE aaAAAFundSdf")>
+    Public Sub GeneralImport_RefusesAStatementThatChangesData(sql As String)
         Connect(FendarenFixture.Wcf)
-        Assert.Equal(0, ClassExcelFunction.GeneralImport("DELETE FROM aaAAAFundSdf", "Sheet1", 1, 1, True))
+        Assert.Equal(0, ClassExcelFunction.GeneralImport(sql, "Sheet1", 1, 1, True))
         Assert.Contains("[Action not allowed] Only Download is allowed", Dialogs())
         Assert.Equal("5", FendarenFixture.Db("-c", """SELECT COUNT(*) FROM aaAAAFundSdf"""))
     End Sub

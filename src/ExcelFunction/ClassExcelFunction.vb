@@ -20,6 +20,8 @@ Public Class ClassExcelFunction
     Private Shared currentUserPassword As String
     Private Shared serviceBaseUrl As String = "https://localhost:44372/api"
     Private Shared jwtToken As String = ""
+    ' A statement that may change data: it does not start with SELECT or WITH, holds a second statement or names a writing command
+    Private Const DataChangingStatement As String = "(?i)^(?!(SELECT|WITH)\b)|;\s*\S|\b(INSERT|UPDATE|DELETE|MERGE|TRUNCATE|DROP|ALTER|CREATE|EXEC|EXECUTE|GRANT|REVOKE|DENY|INTO)\b"
 
     Private Shared Function BuildAuthenticationString(User As String, Pass As String) As String
         Dim DT As DateTime = DateTime.Now
@@ -264,6 +266,10 @@ Public Class ClassExcelFunction
         Dim dsDate As New DataSet
         Dim strSQL As String
         strSQL = "Select MAX(" & sFieldName & ") from " & sTableName & " Where " & sFieldName & sCriteria & "'" & Format(dtSelDate, "dd-MMM-yy") & "'"
+        If System.Text.RegularExpressions.Regex.IsMatch(strSQL, DataChangingStatement) Then
+            MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
+            Return Nothing
+        End If
 
         dsDate.Tables.Clear()
 
@@ -343,6 +349,10 @@ Public Class ClassExcelFunction
                            " Where " & v_sDateCol & " " & v_sCriteria & " '" & v_dtDate & "' " &
                            v_sQuery &
                            " Group By Month(" & v_sDateCol & "),Year(" & v_sDateCol & ") "
+        If System.Text.RegularExpressions.Regex.IsMatch(strSQL, DataChangingStatement) Then
+            MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
+            Return Nothing
+        End If
         dsDate.Tables.Clear()
         If serviceBaseUrl.Contains("SylaNiaService.svc") Then
             Using client = New SylaNia.SylaNiaService.SylaNiaServiceClient(GetHttpBinding(serviceBaseUrl), New System.ServiceModel.EndpointAddress(New Uri(serviceBaseUrl)))
@@ -423,9 +433,7 @@ Public Class ClassExcelFunction
             Dim objsheet As _Worksheet = objSheets(v_sSheet)
 
             v_sSQL = v_sSQL.Trim
-            If Left(v_sSQL, 6).ToUpper.Contains("UPDATE") _
-                Or Left(v_sSQL, 6).ToUpper.Contains("INSERT") _
-                Or Left(v_sSQL, 6).ToUpper.Contains("DELETE") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(v_sSQL, DataChangingStatement) Then
                 MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
                 Return 0
             End If
@@ -558,9 +566,7 @@ Public Class ClassExcelFunction
             Dim objsheet As _Worksheet = objSheets(v_sSheet)
 
             v_sSQL = v_sSQL.Trim
-            If Left(v_sSQL, 6).ToUpper.Contains("UPDATE") _
-               Or Left(v_sSQL, 6).ToUpper.Contains("INSERT") _
-               Or Left(v_sSQL, 6).ToUpper.Contains("DELETE") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(v_sSQL, DataChangingStatement) Then
                 MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
                 Exit Sub
             End If
@@ -702,9 +708,7 @@ Public Class ClassExcelFunction
             objSheets = objBook.Worksheets
 
             v_sSQL = v_sSQL.Trim
-            If Left(v_sSQL, 6).ToUpper.Contains("UPDATE") _
-                Or Left(v_sSQL, 6).ToUpper.Contains("INSERT") _
-                Or Left(v_sSQL, 6).ToUpper.Contains("DELETE") Then
+            If System.Text.RegularExpressions.Regex.IsMatch(v_sSQL, DataChangingStatement) Then
                 MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
                 Return ""
             End If
