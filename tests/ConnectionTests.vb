@@ -39,6 +39,7 @@ Public Class ConnectionTests
         Assert.Equal(0, ClassExcelFunction.GeneralImport("SELECT qFundCode FROM aaAAAFundSdf", "Sheet1", 1, 1, True))
         Assert.Contains("Error connect to web API : 401,  Unauthorized", Dialogs())
         Assert.Equal("", Cell("Sheet1", 1, 1))
+        Assert.Equal("", ClassExcelFunction.GetSingleValuefromDB("SELECT COUNT(*) FROM aaAAAFundSdf"))
     End Sub
 
     <Fact>

@@ -231,6 +231,7 @@ Public Class ClassExcelFunction
             'Get User Information and Check User InActive
             Dim dsUser As New RS_Setting.dsClSecurity._UserDataTable
 
+            Result = 0
             If FendarenServices.SettingService.Get_UserByUserID(usrUserId).Count > 0 Then
                 Result = 1
             End If
@@ -752,10 +753,10 @@ Public Class ClassExcelFunction
                         End If
                     ElseIf response.StatusCode = System.Net.HttpStatusCode.Unauthorized Then
                         MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ",  Unauthorized. Session Expired. Please connect/login again")
-                        Return False
+                        Return ""
                     Else
                         MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ", Message=" & response.Content.ReadAsStringAsync.Result, vbCritical, "Fail to connect")
-                        Return False
+                        Return ""
                     End If
                 End Using
             Else
