@@ -45,10 +45,13 @@ Public Class PasswordTests
     End Sub
 
     <Fact>
-    Public Sub User_ResetPassword_Api_GivesATemporaryPassword()
+    Public Sub User_ResetPassword_Api_MailsATemporaryPasswordWithoutShowingIt()
         Connect(FendarenFixture.Api)
         Assert.True(ClassExcelFunction.User_ResetPassword("dave"))
-        Dim password As String = Dialogs().Split({"Password reset : "}, StringSplitOptions.None)(1).Split(vbLf(0))(0)
+        Dim mail As String = FendarenFixture.Db("-c", """SELECT Body FROM SentMail WHERE MailTo = 'dave@fendaren.test'""")
+        Dim password As String = mail.Substring(mail.LastIndexOf(" ") + 1)
+        Assert.Contains("Please check your email for the new password", Dialogs())
+        Assert.DoesNotContain(password, Dialogs())
         Assert.Equal("t", FendarenFixture.Db("-c", """SELECT Reset FROM _User WHERE U_ID = 'dave'"""))
         Assert.True(ClassExcelFunction.GetConnection("dave", password, FendarenFixture.Api, 30))
     End Sub

@@ -960,7 +960,7 @@ Public Class ClassExcelFunction
                     Dim response = res.Result
                     If response.StatusCode = System.Net.HttpStatusCode.OK Then
                         Dim v_tempPassword As String = Newtonsoft.Json.JsonConvert.DeserializeObject(Of String)(response.Content.ReadAsStringAsync().Result)
-                        MsgBox("Password reset : " & v_tempPassword, vbInformation, "Information")
+                        MsgBox("Temporary password generated successfully. " & vbCrLf & "Please check your email for the new password", vbInformation)
                         Return True
                     ElseIf response.StatusCode = System.Net.HttpStatusCode.Unauthorized Then
                         MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ",  Unauthorized. Session Expired. Please connect/login again")

@@ -41,7 +41,8 @@ Public Class Accounts
                                 userId, EncryptString(oldPassword, userId), EncryptString(newPassword, userId)) = 1
     End Function
 
-    ' Stores a generated temporary password (PasswordMinLength letters and digits) and answers it; Nothing for an unknown user
+    ' Stores a generated temporary password (PasswordMinLength letters and digits), mails it to the user (SentMail) and
+    ' answers it; Nothing for an unknown user
     Public Shared Function ResetPassword(userId As String) As String
         Const Chars As String = "0123456789abcdefghijklmnopqrstuvwxyzABCDEFGHIJKLMNOPQRSTUVWXYZ"
         Dim length As Integer = CInt(GetCompanySetting("PasswordMinLength"))
@@ -56,6 +57,8 @@ Public Class Accounts
         If Database.Execute("UPDATE _User SET Password = @p1, Reset = true WHERE U_ID = @p0", userId, EncryptString(password.ToString(), userId)) = 0 Then
             Return Nothing
         End If
+        Database.Execute("INSERT INTO SentMail (MailTo, Subject, Body) SELECT Email, 'Fendaren OnePortFolio Password Reset', @p1 FROM _User WHERE U_ID = @p0",
+                         userId, "Your password has been reset. Your temporary password is " & password.ToString())
         Return password.ToString()
     End Function
 
