@@ -37,6 +37,7 @@ Public Module Program
             End Try
         Next
 
+        Console.WriteLine("Calculation: " & app.Calculation.ToString())
         For Each sheet As _Worksheet In book.Worksheets
             Console.WriteLine("[" & sheet.Name & "]")
             For Each cell In sheet.UsedCells

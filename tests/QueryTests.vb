@@ -1,3 +1,4 @@
+Imports Microsoft.Office.Interop.Excel
 Imports SylaNia.ExcelFunction
 Imports Xunit
 
@@ -33,6 +34,7 @@ Public Class QueryTests
         Connect(url)
         Dim dates As String() = ClassExcelFunction.GetMonthMaxDate(#3/31/2024#, "BoAAANavHst", "NavDate", "<=").Split(","c)
         Assert.Equal({"'28-Mar-2024'", "'29-Feb-2024'", "'31-Jan-2024'"}, dates.Select(Function(d) d.Trim()).OrderByDescending(Function(d) Date.Parse(d.Trim("'"c))))
+        Assert.Equal(XlCalculation.xlCalculationAutomatic, ExcelDna.Integration.ExcelDnaUtil.Application.Calculation)
     End Sub
 
     <Theory>
@@ -46,6 +48,7 @@ Public Class QueryTests
         Assert.Equal("BD01", Cell("Sheet1", 3, 3))
         Assert.Equal("Short Duration Bond Fund", Cell("Sheet1", 4, 4))
         Assert.Equal("MM01", Cell("Sheet1", 7, 3))
+        Assert.Equal(XlCalculation.xlCalculationAutomatic, ExcelDna.Integration.ExcelDnaUtil.Application.Calculation)
     End Sub
 
     <Fact>

@@ -344,72 +344,75 @@ Public Class ClassExcelFunction
 
         objApp = ExcelDnaUtil.Application
         objApp.Calculation = XlCalculation.xlCalculationManual
+        Try
 
-        GetMonthMaxDate = ""
-        Dim strSQL As String = "Select Max(" & v_sDateCol & ") As " & v_sDateCol & " From " & v_sTable &
-                           " Where " & v_sDateCol & " " & v_sCriteria & " '" & v_dtDate & "' " &
-                           v_sQuery &
-                           " Group By Month(" & v_sDateCol & "),Year(" & v_sDateCol & ") "
-        If System.Text.RegularExpressions.Regex.IsMatch(strSQL, DataChangingStatement) Then
-            MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
-            Return Nothing
-        End If
-        dsDate.Tables.Clear()
-        If serviceBaseUrl.Contains("SylaNiaService.svc") Then
-            Using client = New SylaNia.SylaNiaService.SylaNiaServiceClient(GetHttpBinding(serviceBaseUrl), New System.ServiceModel.EndpointAddress(New Uri(serviceBaseUrl)))
-                ConfigureSylaNiaServiceClient(client)
-                Using scope = New System.ServiceModel.OperationContextScope(client.InnerChannel)
-                    Dim httpRequestProperty = New System.ServiceModel.Channels.HttpRequestMessageProperty()
-                    httpRequestProperty.Headers(System.Net.HttpRequestHeader.Authorization) = WebServiceAuthenticationString
-                    OperationContext.Current.OutgoingMessageProperties(System.ServiceModel.Channels.HttpRequestMessageProperty.Name) = httpRequestProperty
-                    dsDate = client.RunQuery(strSQL)
+            GetMonthMaxDate = ""
+            Dim strSQL As String = "Select Max(" & v_sDateCol & ") As " & v_sDateCol & " From " & v_sTable &
+                               " Where " & v_sDateCol & " " & v_sCriteria & " '" & v_dtDate & "' " &
+                               v_sQuery &
+                               " Group By Month(" & v_sDateCol & "),Year(" & v_sDateCol & ") "
+            If System.Text.RegularExpressions.Regex.IsMatch(strSQL, DataChangingStatement) Then
+                MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
+                Return Nothing
+            End If
+            dsDate.Tables.Clear()
+            If serviceBaseUrl.Contains("SylaNiaService.svc") Then
+                Using client = New SylaNia.SylaNiaService.SylaNiaServiceClient(GetHttpBinding(serviceBaseUrl), New System.ServiceModel.EndpointAddress(New Uri(serviceBaseUrl)))
+                    ConfigureSylaNiaServiceClient(client)
+                    Using scope = New System.ServiceModel.OperationContextScope(client.InnerChannel)
+                        Dim httpRequestProperty = New System.ServiceModel.Channels.HttpRequestMessageProperty()
+                        httpRequestProperty.Headers(System.Net.HttpRequestHeader.Authorization) = WebServiceAuthenticationString
+                        OperationContext.Current.OutgoingMessageProperties(System.ServiceModel.Channels.HttpRequestMessageProperty.Name) = httpRequestProperty
+                        dsDate = client.RunQuery(strSQL)
+                    End Using
                 End Using
-            End Using
-        ElseIf serviceBaseUrl.Contains("/api") Then
-            Using client As HttpClient = New HttpClient()
-                client.BaseAddress = New Uri(serviceBaseUrl & "/")
-                client.DefaultRequestHeaders.Authorization = New Headers.AuthenticationHeaderValue("Bearer", jwtToken)
-                Dim requestContent As String = strSQL
-                If ApiCallUseEncrption() Then
-                    requestContent = SecurityManager.RsaAesEncrypt(strSQL)
-                End If
-                Dim res = client.PostAsJsonAsync("SylaNia/RunGetQuery", requestContent)
-                res.Wait()
-                Dim response = res.Result
-                If response.StatusCode = System.Net.HttpStatusCode.OK Then
-                    dsDate = Newtonsoft.Json.JsonConvert.DeserializeObject(Of DataSet)(response.Content.ReadAsStringAsync().Result)
-                    If dsDate.Tables(0).Rows.Count = 1 Then
-                        Dim blankResult As Boolean = True
-                        For m As Integer = 0 To dsDate.Tables(0).Columns.Count - 1
-                            If Not dsDate.Tables(0).Rows(0)(m) Is DBNull.Value Then
-                                blankResult = False
-                                Exit For
-                            End If
-                        Next
-                        If blankResult Then
-                            dsDate.Tables(0).Rows(0).Delete()
-                        End If
+            ElseIf serviceBaseUrl.Contains("/api") Then
+                Using client As HttpClient = New HttpClient()
+                    client.BaseAddress = New Uri(serviceBaseUrl & "/")
+                    client.DefaultRequestHeaders.Authorization = New Headers.AuthenticationHeaderValue("Bearer", jwtToken)
+                    Dim requestContent As String = strSQL
+                    If ApiCallUseEncrption() Then
+                        requestContent = SecurityManager.RsaAesEncrypt(strSQL)
                     End If
-                ElseIf response.StatusCode = System.Net.HttpStatusCode.Unauthorized Then
-                    MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ",  Unauthorized. Session Expired. Please connect/login again")
-                    Return Nothing
-                Else
-                    MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ", Message=" & response.Content.ReadAsStringAsync.Result, vbCritical, "Fail to connect")
-                    Return Nothing
-                End If
-            End Using
-        Else
-            dsDate = FendarenServices.CommonService.RunQuery(strSQL)
-        End If
-        If dsDate.Tables(0).Rows.Count > 0 Then
-            For ictr = 0 To dsDate.Tables(0).Rows.Count - 1
-                If GetMonthMaxDate <> "" Then
-                    GetMonthMaxDate = GetMonthMaxDate & ", "
-                End If
-                GetMonthMaxDate = String.Format("{0}'{1}' ", GetMonthMaxDate, Format(dsDate.Tables(0).Rows(ictr).Item(0), "dd-MMM-yyyy"))
-            Next
-        End If
-
+                    Dim res = client.PostAsJsonAsync("SylaNia/RunGetQuery", requestContent)
+                    res.Wait()
+                    Dim response = res.Result
+                    If response.StatusCode = System.Net.HttpStatusCode.OK Then
+                        dsDate = Newtonsoft.Json.JsonConvert.DeserializeObject(Of DataSet)(response.Content.ReadAsStringAsync().Result)
+                        If dsDate.Tables(0).Rows.Count = 1 Then
+                            Dim blankResult As Boolean = True
+                            For m As Integer = 0 To dsDate.Tables(0).Columns.Count - 1
+                                If Not dsDate.Tables(0).Rows(0)(m) Is DBNull.Value Then
+                                    blankResult = False
+                                    Exit For
+                                End If
+                            Next
+                            If blankResult Then
+                                dsDate.Tables(0).Rows(0).Delete()
+                            End If
+                        End If
+                    ElseIf response.StatusCode = System.Net.HttpStatusCode.Unauthorized Then
+                        MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ",  Unauthorized. Session Expired. Please connect/login again")
+                        Return Nothing
+                    Else
+                        MsgBox("Error connect to web API : " & CInt(response.StatusCode) & ", Message=" & response.Content.ReadAsStringAsync.Result, vbCritical, "Fail to connect")
+                        Return Nothing
+                    End If
+                End Using
+            Else
+                dsDate = FendarenServices.CommonService.RunQuery(strSQL)
+            End If
+            If dsDate.Tables(0).Rows.Count > 0 Then
+                For ictr = 0 To dsDate.Tables(0).Rows.Count - 1
+                    If GetMonthMaxDate <> "" Then
+                        GetMonthMaxDate = GetMonthMaxDate & ", "
+                    End If
+                    GetMonthMaxDate = String.Format("{0}'{1}' ", GetMonthMaxDate, Format(dsDate.Tables(0).Rows(ictr).Item(0), "dd-MMM-yyyy"))
+                Next
+            End If
+        Finally
+            objApp.Calculation = XlCalculation.xlCalculationAutomatic
+        End Try
 
     End Function
 
@@ -513,6 +516,8 @@ Public Class ClassExcelFunction
             End If
             Return 0
 
+        Finally
+            objApp.Calculation = XlCalculation.xlCalculationAutomatic
         End Try
 
     End Function
@@ -553,6 +558,8 @@ Public Class ClassExcelFunction
             End If
             Return 0
 
+        Finally
+            objApp.Calculation = XlCalculation.xlCalculationAutomatic
         End Try
 
     End Function
@@ -635,6 +642,8 @@ Public Class ClassExcelFunction
                 MsgBox("ImportHeaderOnly:" & ex.Message, vbCritical, "Error")
                 Throw
             End If
+        Finally
+            objApp.Calculation = XlCalculation.xlCalculationAutomatic
         End Try
 
     End Sub
