@@ -37,6 +37,19 @@ Public Class QueryTests
         Assert.Equal(XlCalculation.xlCalculationAutomatic, ExcelDna.Integration.ExcelDnaUtil.Application.Calculation)
     End Sub
 
+    <Fact>
+    Public Sub DateQueries_InADayFirstLocale_SendADateTheServerReads()
+        Connect(FendarenFixture.Api)
+        Dim culture As Globalization.CultureInfo = Globalization.CultureInfo.CurrentCulture
+        Globalization.CultureInfo.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Try
+            Assert.Equal(#3/15/2024#, ClassExcelFunction.GetMaxDate(#3/20/2024#, "NavDate", "BoAAANavHst", "<="))
+            Assert.Equal(3, ClassExcelFunction.GetMonthMaxDate(#3/31/2024#, "BoAAANavHst", "NavDate", "<=").Split(","c).Length)
+        Finally
+            Globalization.CultureInfo.CurrentCulture = culture
+        End Try
+    End Sub
+
     <Theory>
     <InlineData(FendarenFixture.Api)>
     <InlineData(FendarenFixture.Wcf)>

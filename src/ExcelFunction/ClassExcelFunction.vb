@@ -266,7 +266,7 @@ Public Class ClassExcelFunction
     Public Shared Function GetMaxDate(ByVal dtSelDate As Date, ByVal sFieldName As String, ByVal sTableName As String, ByVal sCriteria As String) As Date
         Dim dsDate As New DataSet
         Dim strSQL As String
-        strSQL = "Select MAX(" & sFieldName & ") from " & sTableName & " Where " & sFieldName & sCriteria & "'" & Format(dtSelDate, "dd-MMM-yy") & "'"
+        strSQL = "Select MAX(" & sFieldName & ") from " & sTableName & " Where " & sFieldName & sCriteria & "'" & dtSelDate.ToString("dd-MMM-yy", Globalization.CultureInfo.InvariantCulture) & "'"
         If System.Text.RegularExpressions.Regex.IsMatch(strSQL, DataChangingStatement) Then
             MsgBox("Only Download is allowed", vbCritical, "Action not allowed")
             Return Nothing
@@ -348,7 +348,7 @@ Public Class ClassExcelFunction
 
             GetMonthMaxDate = ""
             Dim strSQL As String = "Select Max(" & v_sDateCol & ") As " & v_sDateCol & " From " & v_sTable &
-                               " Where " & v_sDateCol & " " & v_sCriteria & " '" & v_dtDate & "' " &
+                               " Where " & v_sDateCol & " " & v_sCriteria & " '" & v_dtDate.ToString("dd-MMM-yyyy", Globalization.CultureInfo.InvariantCulture) & "' " &
                                v_sQuery &
                                " Group By Month(" & v_sDateCol & "),Year(" & v_sDateCol & ") "
             If System.Text.RegularExpressions.Regex.IsMatch(strSQL, DataChangingStatement) Then
